@@ -1,0 +1,6 @@
+''' <summary>
+''' No code here. The designer shows it maximized and borderless over its background image.
+''' </summary>
+Public Class _1024x768
+
+End Class

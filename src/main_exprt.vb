@@ -1,0 +1,463 @@
+Partial Public Class main_exprt
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Shows the fake crash screen for the current choices. In custom mode the loaded text goes to
+    ''' custombsod. In image mode one stock form is picked by colour and resolution. bsodtimer opens
+    ''' alongside in both cases.
+    ''' </summary>
+    Private Sub MakeBSOD()
+        If rbCUSTOMBSOD.Checked = True Then
+            ' In Visual Basic a string compared to Nothing also matches an empty string, so a
+            ' cleared text box counts as "no file chosen".
+            If tbBSODFile.Text = Nothing Then
+                Dim Msg As String, Style As MsgBoxStyle, Title As String, Response As MsgBoxResult
+                Msg = "You need to choose a custom .bsod-file. Or you need to extract the .bsod-file from the .zip-file you downloaded."
+                Style = MsgBoxStyle.Critical
+                Title = Application.ProductName & " - Custom BSOD"
+                Response = MsgBox(Msg, Style, Title)
+                If Response = MsgBoxResult.Ok Then
+                End If
+            Else
+                ' A text longer than 9999 characters opens nothing and shows no message.
+                ' customBSODtxtLENGTH lets the user see the count against this limit.
+                If tbBSODFile.TextLength > "9999" Then
+                Else
+                    ' The text is copied in before Show, so the form already holds it when it
+                    ' appears.
+                    custombsod.custombsodtext.Text = tbBSODFile.Text
+                    custombsod.Show()
+                    bsodtimer.Show()
+                End If
+            End If
+        ElseIf rbIMAGEBSOD.Checked = True Then
+            ' The countdown window opens before the image form. In custom mode it opens after
+            ' custombsod.
+            bsodtimer.Show()
+            ' Each branch needs one colour button and one resolution button, so the 28 resolution
+            ' buttons times blue or black give 56 branches. TopMost keeps the chosen form above
+            ' every other window, including this one.
+            If rbBSODBlue.Checked = True And RadioButton10.Checked = True Then
+                blue_800x600.Show()
+                blue_800x600.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton10.Checked = True Then
+                _800x600.Show()
+                _800x600.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton11.Checked = True Then
+                blue_1024x768.Show()
+                blue_1024x768.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton11.Checked = True Then
+                _1024x768.Show()
+                _1024x768.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton12.Checked = True Then
+                blue_1152x864.Show()
+                blue_1152x864.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton12.Checked = True Then
+                _1152x864.Show()
+                _1152x864.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton13.Checked = True Then
+                blue_1280x720.Show()
+                blue_1280x720.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton13.Checked = True Then
+                _1280x720.Show()
+                _1280x720.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton14.Checked = True Then
+                blue_1280x800.Show()
+                blue_1280x800.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton14.Checked = True Then
+                _1280x800.Show()
+                _1280x800.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton15.Checked = True Then
+                blue_1280x1024.Show()
+                blue_1280x1024.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton15.Checked = True Then
+                _1280x1024.Show()
+                _1280x1024.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton16.Checked = True Then
+                blue_1400x1050.Show()
+                blue_1400x1050.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton16.Checked = True Then
+                _1400x1050.Show()
+                _1400x1050.TopMost = True
+            ElseIf rbBSODBlue.Checked = True And RadioButton17.Checked = True Then
+                blue_1440x900.Show()
+                blue_1440x900.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton17.Checked = True Then
+                _1440x900.TopMost = True
+                _1440x900.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton18.Checked = True Then
+                blue_1600x1200.Show()
+                blue_1600x1200.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton18.Checked = True Then
+                _1600x1200.TopMost = True
+                _1600x1200.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton19.Checked = True Then
+                blue_1680x1050.Show()
+                blue_1680x1050.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton19.Checked = True Then
+                _1680x1050.TopMost = True
+                _1680x1050.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton20.Checked = True Then
+                blue_1920x1080.Show()
+                blue_1920x1080.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton20.Checked = True Then
+                _1920x1080.TopMost = True
+                _1920x1080.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton21.Checked = True Then
+                blue_1920x1200.Show()
+                blue_1920x1200.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton21.Checked = True Then
+                _1920x1200.TopMost = True
+                _1920x1200.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton22.Checked = True Then
+                blue_2048x1080.Show()
+                blue_2048x1080.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton22.Checked = True Then
+                _2048x1080.TopMost = True
+                _2048x1080.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton23.Checked = True Then
+                blue_2048x1152.Show()
+                blue_2048x1152.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton23.Checked = True Then
+                _2048x1152.TopMost = True
+                _2048x1152.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton24.Checked = True Then
+                blue_2048x1536.Show()
+                blue_2048x1536.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton24.Checked = True Then
+                _2048x1536.TopMost = True
+                _2048x1536.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton25.Checked = True Then
+                blue_2560x1600.Show()
+                blue_2560x1600.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton25.Checked = True Then
+                _2560x1600.TopMost = True
+                _2560x1600.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton26.Checked = True Then
+                blue_2560x2048.Show()
+                blue_2560x2048.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton26.Checked = True Then
+                _2560x2048.TopMost = True
+                _2560x2048.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton27.Checked = True Then
+                blue_3200x2048.Show()
+                blue_3200x2048.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton27.Checked = True Then
+                _3200x2048.TopMost = True
+                _3200x2048.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton28.Checked = True Then
+                blue_3200x2400.Show()
+                blue_3200x2400.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton28.Checked = True Then
+                _3200x2400.TopMost = True
+                _3200x2400.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton29.Checked = True Then
+                blue_3480x2400.Show()
+                blue_3480x2400.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton29.Checked = True Then
+                _3840x2400.TopMost = True
+                _3840x2400.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton30.Checked = True Then
+                blue_4096x2304.Show()
+                blue_4096x2304.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton30.Checked = True Then
+                _4096x2304.TopMost = True
+                _4096x2304.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton31.Checked = True Then
+                blue_4096x3072.Show()
+                blue_4096x3072.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton31.Checked = True Then
+                _4096x3072.TopMost = True
+                _4096x3072.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton32.Checked = True Then
+                blue_5120x3200.Show()
+                blue_5120x3200.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton32.Checked = True Then
+                _5120x3200.TopMost = True
+                _5120x3200.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton33.Checked = True Then
+                blue_5120x4096.Show()
+                blue_5120x4096.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton33.Checked = True Then
+                _5120x4096.TopMost = True
+                _5120x4096.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton34.Checked = True Then
+                blue_6400x4096.Show()
+                blue_6400x4096.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton34.Checked = True Then
+                _6400x4096.TopMost = True
+                _6400x4096.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton35.Checked = True Then
+                blue_6400x4800.Show()
+                blue_6400x4800.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton35.Checked = True Then
+                _6400x4800.TopMost = True
+                _6400x4800.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton36.Checked = True Then
+                blue_7680x4320.Show()
+                blue_7680x4320.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton36.Checked = True Then
+                _7680x4320.TopMost = True
+                _7680x4320.Show()
+            ElseIf rbBSODBlue.Checked = True And RadioButton37.Checked = True Then
+                blue_7680x4800.Show()
+                blue_7680x4800.TopMost = True
+            ElseIf rbBSODBlack.Checked = True And RadioButton37.Checked = True Then
+                _7680x4800.TopMost = True
+                _7680x4800.Show()
+            Else
+                ' Reached when no colour and resolution pair matches. For example, no resolution
+                ' button is checked or the custom colour button is checked.
+                Dim Msg As String, Style As MsgBoxStyle, Title As String, Response As MsgBoxResult
+                Msg = "Error 1101: Something went wrong. Please report this error to Northwind Labs."
+                Style = MsgBoxStyle.Critical
+                Title = "BSOD Mkr - Error"
+                Response = MsgBox(Msg, Style, Title)
+                If Response = MsgBoxResult.Ok Then
+                End If
+            End If
+        End If
+    End Sub
+    ' Handles RESETbtn.Click
+    Private Sub RESETbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RESETbtn.Click
+        ' If rbIMAGEBSOD is already checked, setting it below raises no CheckedChanged. Blue and
+        ' the first resolution are therefore set here directly rather than left to its handler.
+        rbBSODBlue.Checked = True
+        RadioButton10.Checked = True
+
+        rbIMAGEBSOD.Checked = True
+        rbKBenable.Checked = True
+        Dim x As Integer
+        ' The integer becomes the string "30", and FindString returns the first item starting with
+        ' it. If none matches it returns -1, which clears the selection.
+        x = ComboBox2.FindString(30)
+        ComboBox2.SelectedIndex = x
+
+    End Sub
+    ' Handles EnableToolStripMenuItem1.Click
+    Private Sub EnableToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableToolStripMenuItem1.Click
+        WinAero.ActivateAero()
+    End Sub
+    ' Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The dialog result is ignored here. The file is read in OpenFileDialog1_FileOk, which
+        ' only fires when the user confirms a file.
+        OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.CurrentDirectory
+        OpenFileDialog1.Title = "Open a .BSOD-file"
+        OpenFileDialog1.Filter = "BSOD Files|*.bsod"
+        OpenFileDialog1.ShowDialog()
+    End Sub
+    ' Handles OpenFileDialog1.FileOk
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+        tbFile.Text = OpenFileDialog1.FileName
+
+        ' The whole file is read into tbBSODFile. That text box is both the preview and the source
+        ' MakeBSOD copies from.
+        Dim readText As New IO.StreamReader(tbFile.Text)
+        tbBSODFile.Text = readText.ReadToEnd()
+        readText.Close()
+    End Sub
+    ' Handles ToolStripStatusLabel2.Click
+    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click
+        System.Diagnostics.Process.Start("http://vendor.example/")
+    End Sub
+    ' Handles rbCUSTOMBSOD.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCUSTOMBSOD.CheckedChanged
+
+        GroupBox1.Enabled = True
+        GroupBox2.Enabled = True
+        RadioButton3.Enabled = True
+        tbSwidth.Enabled = True
+        tbSheight.Enabled = True
+        Label3.Enabled = True
+        ' Resolution buttons only apply to stock images. A custom screen uses its text on a colour
+        ' instead.
+        RadioButton10.Enabled = False
+        RadioButton11.Enabled = False
+        RadioButton12.Enabled = False
+        RadioButton13.Enabled = False
+        RadioButton14.Enabled = False
+        RadioButton15.Enabled = False
+        RadioButton16.Enabled = False
+        RadioButton17.Enabled = False
+        RadioButton18.Enabled = False
+        RadioButton19.Enabled = False
+        RadioButton20.Enabled = False
+        RadioButton21.Enabled = False
+        RadioButton22.Enabled = False
+        RadioButton23.Enabled = False
+        RadioButton24.Enabled = False
+        RadioButton25.Enabled = False
+        RadioButton26.Enabled = False
+        RadioButton27.Enabled = False
+        RadioButton28.Enabled = False
+        RadioButton29.Enabled = False
+        RadioButton30.Enabled = False
+        RadioButton31.Enabled = False
+        RadioButton32.Enabled = False
+        RadioButton33.Enabled = False
+        RadioButton34.Enabled = False
+        RadioButton35.Enabled = False
+        RadioButton36.Enabled = False
+        RadioButton37.Enabled = False
+        RadioButton3.Checked = True
+
+        ' The preview takes the selected screen colour. With the custom colour checked, neither
+        ' branch runs and the preview keeps its current colour.
+        If rbBSODBlue.Checked = True Then
+            tbBSODFile.BackColor = Color.DarkBlue
+        ElseIf rbBSODBlack.Checked = True Then
+            tbBSODFile.BackColor = Color.Black
+        End If
+
+        ' The custom colour option is offered only in custom mode. The image handler disables it
+        ' again.
+        rbBSODCustomColor.Enabled = True
+    End Sub
+    ' Handles rbIMAGEBSOD.CheckedChanged
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbIMAGEBSOD.CheckedChanged
+
+        GroupBox1.Enabled = False
+        GroupBox2.Enabled = False
+        RadioButton3.Enabled = False
+        ' Stock images exist only in blue and black, so the colour goes back to blue.
+        rbBSODBlue.Checked = True
+        tbSwidth.Enabled = False
+        tbSheight.Enabled = False
+        Label3.Enabled = False
+        RadioButton10.Enabled = True
+        RadioButton11.Enabled = True
+        RadioButton12.Enabled = True
+        RadioButton13.Enabled = True
+        RadioButton14.Enabled = True
+        RadioButton15.Enabled = True
+        RadioButton16.Enabled = True
+        RadioButton17.Enabled = True
+        RadioButton18.Enabled = True
+        RadioButton19.Enabled = True
+        RadioButton20.Enabled = True
+        RadioButton21.Enabled = True
+        RadioButton22.Enabled = True
+        RadioButton23.Enabled = True
+        RadioButton24.Enabled = True
+        RadioButton25.Enabled = True
+        RadioButton26.Enabled = True
+        RadioButton27.Enabled = True
+        RadioButton28.Enabled = True
+        RadioButton29.Enabled = True
+        RadioButton30.Enabled = True
+        RadioButton31.Enabled = True
+        RadioButton32.Enabled = True
+        RadioButton33.Enabled = True
+        RadioButton34.Enabled = True
+        RadioButton35.Enabled = True
+        RadioButton36.Enabled = True
+        RadioButton37.Enabled = True
+        ' The first resolution button is the default, so MakeBSOD always has a resolution to
+        ' match.
+        RadioButton10.Checked = True
+        tbBSODFile.BackColor = Color.WhiteSmoke
+        ' Clearing both boxes drops any loaded custom text. A later switch back to custom mode
+        ' then asks for a file again.
+        tbFile.Text = ""
+        tbBSODFile.Text = ""
+        rbBSODCustomColor.Enabled = False
+    End Sub
+    ' Handles rbBSODBlack.CheckedChanged
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlack.CheckedChanged
+        ' Black is a stock colour, so the custom colour picker is locked. In image mode only the
+        ' swatch shows the colour, while in custom mode the preview takes it too.
+        btnBSODCustomColor.Enabled = False
+        pbBSODCustomColor.Enabled = False
+        If rbIMAGEBSOD.Checked = True Then
+            tbBSODFile.BackColor = Color.WhiteSmoke
+            pbBSODCustomColor.BackColor = Color.Black
+        ElseIf rbCUSTOMBSOD.Checked = True Then
+            tbBSODFile.BackColor = Color.Black
+            pbBSODCustomColor.BackColor = Color.Black
+        End If
+    End Sub
+    ' Handles rbBSODBlue.CheckedChanged
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlue.CheckedChanged
+        ' Same as the black handler, with dark blue.
+        btnBSODCustomColor.Enabled = False
+        pbBSODCustomColor.Enabled = False
+        If rbIMAGEBSOD.Checked = True Then
+            tbBSODFile.BackColor = Color.WhiteSmoke
+            pbBSODCustomColor.BackColor = Color.DarkBlue
+        ElseIf rbCUSTOMBSOD.Checked = True Then
+            tbBSODFile.BackColor = Color.DarkBlue
+            pbBSODCustomColor.BackColor = Color.DarkBlue
+        End If
+    End Sub
+    ' Handles DonateToolStripMenuItem1.Click
+    Private Sub DonateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DonateToolStripMenuItem1.Click
+        System.Diagnostics.Process.Start("http://vendor.example/donate/")
+    End Sub
+
+    ' Handles BSODEditorToolStripMenuItem.Click
+    Private Sub BSODEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSODEditorToolStripMenuItem.Click
+        bsod_editor.ShowDialog()
+    End Sub
+
+    ' Handles tbFile.Click
+    Private Sub tbFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbFile.Click
+        ' Clicking the path box opens the same file dialog as Button1.
+        Button1.PerformClick()
+    End Sub
+    ' Handles NormalModeToolStripMenuItem.Click
+    Private Sub NormalModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalModeToolStripMenuItem.Click
+        ' Hides this window and brings up main_nrml. Setting TopMost to True and then False raises
+        ' main_nrml to the front without leaving it pinned above other windows.
+        Me.WindowState = FormWindowState.Minimized
+        Me.Visible = False
+        main_nrml.Visible = True
+        main_nrml.WindowState = FormWindowState.Normal
+        main_nrml.TopMost = True
+        main_nrml.TopMost = False
+        main_nrml.Show()
+    End Sub
+
+    ' Handles btnBSODCustomColor.Click
+    Private Sub btnBSODCustomColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBSODCustomColor.Click
+        ' The dialog result is ignored. On Cancel ColorDialog1.Color keeps its previous value, so
+        ' the swatch gets the last chosen colour again.
+        ColorDialog1.ShowDialog()
+        pbBSODCustomColor.BackColor = ColorDialog1.Color
+    End Sub
+    ' Handles rbBSODCustomColor.CheckedChanged
+    Private Sub rbBSODCustomColor_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODCustomColor.CheckedChanged
+        btnBSODCustomColor.Enabled = True
+        pbBSODCustomColor.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the preview colour in step with the swatch, but only in custom mode. In image mode the
+    ''' preview stays WhiteSmoke.
+    ''' </summary>
+    Private Sub pbBSODCustomColor_BackColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If rbCUSTOMBSOD.Checked = True Then
+            tbBSODFile.BackColor = pbBSODCustomColor.BackColor
+        ElseIf rbIMAGEBSOD.Checked = True Then
+        End If
+    End Sub
+
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SettingsForm.ShowDialog()
+    End Sub
+
+    Private Sub main_exprt_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        ' Application.Exit closes every open form, including hidden ones such as main_nrml.
+        ' Closing this window therefore ends the whole program.
+        Application.Exit()
+    End Sub
+
+    Private Sub tbBSODFile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbBSODFile.TextChanged
+        ' Shows the text length so it can be checked against the 9999-character limit in MakeBSOD.
+        customBSODtxtLENGTH.Text = tbBSODFile.TextLength
+    End Sub
+
+    Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        System.Diagnostics.Process.Start("http://www.product.example/")
+    End Sub
+End Class
