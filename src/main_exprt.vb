@@ -59,116 +59,116 @@ Partial Public Class main_exprt
                 blue_1280x720.Show()
                 blue_1280x720.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton13.Checked = True Then
-                _1280x720.Show()
-                _1280x720.TopMost = True
+                Display1280x720Form.Show()
+                Display1280x720Form.TopMost = True
             ElseIf rbBSODBlue.Checked = True And RadioButton14.Checked = True Then
                 blue_1280x800.Show()
                 blue_1280x800.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton14.Checked = True Then
-                _1280x800.Show()
-                _1280x800.TopMost = True
+                Display1280x800Form.Show()
+                Display1280x800Form.TopMost = True
             ElseIf rbBSODBlue.Checked = True And RadioButton15.Checked = True Then
                 blue_1280x1024.Show()
                 blue_1280x1024.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton15.Checked = True Then
-                _1280x1024.Show()
-                _1280x1024.TopMost = True
+                Display1280x1024Form.Show()
+                Display1280x1024Form.TopMost = True
             ElseIf rbBSODBlue.Checked = True And RadioButton16.Checked = True Then
                 blue_1400x1050.Show()
                 blue_1400x1050.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton16.Checked = True Then
-                _1400x1050.Show()
-                _1400x1050.TopMost = True
+                Display1400x1050Form.Show()
+                Display1400x1050Form.TopMost = True
             ElseIf rbBSODBlue.Checked = True And RadioButton17.Checked = True Then
                 blue_1440x900.Show()
                 blue_1440x900.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton17.Checked = True Then
-                _1440x900.TopMost = True
-                _1440x900.Show()
+                Display1440x900Form.TopMost = True
+                Display1440x900Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton18.Checked = True Then
                 blue_1600x1200.Show()
                 blue_1600x1200.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton18.Checked = True Then
-                _1600x1200.TopMost = True
-                _1600x1200.Show()
+                Display1600x1200Form.TopMost = True
+                Display1600x1200Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton19.Checked = True Then
                 blue_1680x1050.Show()
                 blue_1680x1050.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton19.Checked = True Then
-                _1680x1050.TopMost = True
-                _1680x1050.Show()
+                Display1680x1050Form.TopMost = True
+                Display1680x1050Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton20.Checked = True Then
                 blue_1920x1080.Show()
                 blue_1920x1080.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton20.Checked = True Then
-                _1920x1080.TopMost = True
-                _1920x1080.Show()
+                Display1920x1080Form.TopMost = True
+                Display1920x1080Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton21.Checked = True Then
                 blue_1920x1200.Show()
                 blue_1920x1200.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton21.Checked = True Then
-                _1920x1200.TopMost = True
-                _1920x1200.Show()
+                Display1920x1200Form.TopMost = True
+                Display1920x1200Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton22.Checked = True Then
                 blue_2048x1080.Show()
                 blue_2048x1080.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton22.Checked = True Then
-                _2048x1080.TopMost = True
-                _2048x1080.Show()
+                Resolution2048x1080Form.TopMost = True
+                Resolution2048x1080Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton23.Checked = True Then
                 blue_2048x1152.Show()
                 blue_2048x1152.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton23.Checked = True Then
-                _2048x1152.TopMost = True
-                _2048x1152.Show()
+                Resolution2048x1152Form.TopMost = True
+                Resolution2048x1152Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton24.Checked = True Then
                 blue_2048x1536.Show()
                 blue_2048x1536.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton24.Checked = True Then
-                _2048x1536.TopMost = True
-                _2048x1536.Show()
+                Resolution2048x1536Form.TopMost = True
+                Resolution2048x1536Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton25.Checked = True Then
                 blue_2560x1600.Show()
                 blue_2560x1600.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton25.Checked = True Then
-                _2560x1600.TopMost = True
-                _2560x1600.Show()
+                Resolution2560x1600Form.TopMost = True
+                Resolution2560x1600Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton26.Checked = True Then
                 blue_2560x2048.Show()
                 blue_2560x2048.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton26.Checked = True Then
-                _2560x2048.TopMost = True
-                _2560x2048.Show()
+                Resolution2560x2048Form.TopMost = True
+                Resolution2560x2048Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton27.Checked = True Then
                 blue_3200x2048.Show()
                 blue_3200x2048.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton27.Checked = True Then
-                _3200x2048.TopMost = True
-                _3200x2048.Show()
+                Resolution3200x2048Form.TopMost = True
+                Resolution3200x2048Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton28.Checked = True Then
                 blue_3200x2400.Show()
                 blue_3200x2400.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton28.Checked = True Then
-                _3200x2400.TopMost = True
-                _3200x2400.Show()
+                Resolution3200x2400Form.TopMost = True
+                Resolution3200x2400Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton29.Checked = True Then
                 blue_3480x2400.Show()
                 blue_3480x2400.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton29.Checked = True Then
-                _3840x2400.TopMost = True
-                _3840x2400.Show()
+                Resolution3840x2400Form.TopMost = True
+                Resolution3840x2400Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton30.Checked = True Then
                 blue_4096x2304.Show()
                 blue_4096x2304.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton30.Checked = True Then
-                _4096x2304.TopMost = True
-                _4096x2304.Show()
+                Resolution4096x2304Form.TopMost = True
+                Resolution4096x2304Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton31.Checked = True Then
                 blue_4096x3072.Show()
                 blue_4096x3072.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton31.Checked = True Then
-                _4096x3072.TopMost = True
-                _4096x3072.Show()
+                Resolution4096x3072Form.TopMost = True
+                Resolution4096x3072Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton32.Checked = True Then
                 blue_5120x3200.Show()
                 blue_5120x3200.TopMost = True
@@ -217,6 +217,10 @@ Partial Public Class main_exprt
                 End If
             End If
         End If
+    End Sub
+    ' Handles Button93.Click
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
+        MakeBSOD()
     End Sub
     ' Handles RESETbtn.Click
     Private Sub RESETbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RESETbtn.Click
@@ -435,18 +439,18 @@ Partial Public Class main_exprt
     ''' Keeps the preview colour in step with the swatch, but only in custom mode. In image mode the
     ''' preview stays WhiteSmoke.
     ''' </summary>
-    Private Sub pbBSODCustomColor_BackColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pbBSODCustomColor_BackColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbBSODCustomColor.BackColorChanged
         If rbCUSTOMBSOD.Checked = True Then
             tbBSODFile.BackColor = pbBSODCustomColor.BackColor
         ElseIf rbIMAGEBSOD.Checked = True Then
         End If
     End Sub
 
-    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
         SettingsForm.ShowDialog()
     End Sub
 
-    Private Sub main_exprt_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub main_exprt_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Application.Exit closes every open form, including hidden ones such as main_nrml.
         ' Closing this window therefore ends the whole program.
         Application.Exit()
@@ -457,7 +461,7 @@ Partial Public Class main_exprt
         customBSODtxtLENGTH.Text = tbBSODFile.TextLength
     End Sub
 
-    Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.product.example/")
     End Sub
 End Class
