@@ -453,7 +453,9 @@ Partial Public Class main_exprt
     Private Sub main_exprt_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Application.Exit closes every open form, including hidden ones such as main_nrml.
         ' Closing this window therefore ends the whole program.
-        Application.Exit()
+        ' Mono's Application.Exit raises FormClosing again on every form, this one too, so the
+        ' call is made once, not again from inside Application.Exit.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub tbBSODFile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbBSODFile.TextChanged
@@ -463,5 +465,52 @@ Partial Public Class main_exprt
 
     Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://www.product.example/")
+    End Sub
+
+    ' Handles DisableToolStripMenuItem1.Click
+    Private Sub DisableToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisableToolStripMenuItem1.Click
+        WinAero.DeactivateAero()
+    End Sub
+    ' Handles ExitToolStripMenuItem1.Click
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        ' main_exprt_FormClosing turns the closing of this window into the end of the program.
+        Me.Close()
+    End Sub
+    ' Handles AboutToolStripMenuItem1.Click
+    Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+        Dim Msg As String, Style As MsgBoxStyle, Title As String
+        Msg = Application.ProductName & " " & Application.ProductVersion
+        Style = MsgBoxStyle.Information
+        Title = Application.ProductName & " - About"
+        MsgBox(Msg, Style, Title)
+    End Sub
+    ' Handles WhatsMyScreenResolutionToolStripMenuItem1.Click
+    Private Sub WhatsMyScreenResolutionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WhatsMyScreenResolutionToolStripMenuItem1.Click
+        ' The figure to pick a resolution button by.
+        Dim Msg As String, Style As MsgBoxStyle, Title As String
+        Msg = "Your screen resolution is " & Screen.PrimaryScreen.Bounds.Width & "x" & Screen.PrimaryScreen.Bounds.Height & "."
+        Style = MsgBoxStyle.Information
+        Title = Application.ProductName & " - Screen resolution"
+        MsgBox(Msg, Style, Title)
+    End Sub
+    ' Handles HowToUseBSODMkrToolStripMenuItem1.Click
+    Private Sub HowToUseBSODMkrToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HowToUseBSODMkrToolStripMenuItem1.Click
+        Dim Msg As String, Style As MsgBoxStyle, Title As String
+        Msg = "1. Choose Image BSOD for a stock picture, or Custom BSOD for the text of a .bsod-file." & vbNewLine &
+              "2. Choose the colour: blue or black, or a colour of your own in custom mode." & vbNewLine &
+              "3. Image BSOD: choose your screen's resolution. Custom BSOD: browse for a .bsod-file and set its size." & vbNewLine &
+              "4. Choose how many seconds the countdown lasts." & vbNewLine &
+              "5. Click Make BSOD. The screen closes when the countdown ends."
+        Style = MsgBoxStyle.Information
+        Title = Application.ProductName & " - How to use"
+        MsgBox(Msg, Style, Title)
+    End Sub
+    ' Handles CheckForUpdatesToolStripMenuItem1.Click
+    Private Sub CheckForUpdatesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem1.Click
+        System.Diagnostics.Process.Start("http://www.product.example/")
+    End Sub
+    ' Handles ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
+    Private Sub ReportABugToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
+        System.Diagnostics.Process.Start("http://vendor.example/")
     End Sub
 End Class

@@ -16,6 +16,8 @@ Public Class main_nrml
     End Sub
 
     Private Sub main_nrml_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        ' Mono's Application.Exit raises FormClosing again on every form, this one too, so the
+        ' call is made once, not again from inside Application.Exit.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 End Class
