@@ -261,8 +261,8 @@ Partial Public Class main_exprt
         tbBSODFile.Text = readText.ReadToEnd()
         readText.Close()
     End Sub
-    ' Handles ToolStripStatusLabel2.Click
-    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click
+    ' Handles ToolStripStatusLabel2.Click, ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
+    Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click, ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
         System.Diagnostics.Process.Start("http://vendor.example/")
     End Sub
     ' Handles rbCUSTOMBSOD.CheckedChanged
@@ -463,7 +463,7 @@ Partial Public Class main_exprt
         customBSODtxtLENGTH.Text = tbBSODFile.TextLength
     End Sub
 
-    Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolStripMenuItem.Click
+    Private Sub HomepageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageToolStripMenuItem.Click, CheckForUpdatesToolStripMenuItem1.Click
         System.Diagnostics.Process.Start("http://www.product.example/")
     End Sub
 
@@ -504,13 +504,5 @@ Partial Public Class main_exprt
         Style = MsgBoxStyle.Information
         Title = Application.ProductName & " - How to use"
         MsgBox(Msg, Style, Title)
-    End Sub
-    ' Handles CheckForUpdatesToolStripMenuItem1.Click
-    Private Sub CheckForUpdatesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem1.Click
-        System.Diagnostics.Process.Start("http://www.product.example/")
-    End Sub
-    ' Handles ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
-    Private Sub ReportABugToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportABugToolStripMenuItem2.Click, SubmitATicketToolStripMenuItem1.Click
-        System.Diagnostics.Process.Start("http://vendor.example/")
     End Sub
 End Class
