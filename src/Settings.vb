@@ -21,9 +21,10 @@ Public Class Settings
 
         Dim settingString As String() = IO.File.ReadAllLines(SettingsForm.settingsFilePath)
         For Each word As String In settingString
-            ' Every line must contain "=", because part 0 is cut at that separator.
+            ' A line without "=" holds no setting; the value is everything after the first "=".
+            If word.Contains("=") = False Then Continue For
             Dim wName As String = word.GetSplit(0, "=")
-            Dim wValue As String = word.GetSplit(1, "=")
+            Dim wValue As String = word.Substring(word.IndexOf("=") + 1)
             If wName = Name Then
                 Return wValue
             End If
@@ -41,8 +42,9 @@ Public Class Settings
         Dim settingString As String() = IO.File.ReadAllLines(SettingsForm.settingsFilePath)
         Dim newList As New List(Of String)
         For Each word As String In settingString
+            If word.Contains("=") = False Then newList.Add(word) : Continue For
             Dim wName As String = word.GetSplit(0, "=")
-            Dim wValue As String = word.GetSplit(1, "=")
+            Dim wValue As String = word.Substring(word.IndexOf("=") + 1)
             If wName = Name Then wValue = Value
             newList.Add(wName & "=" & wValue)
         Next
