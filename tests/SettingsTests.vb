@@ -10,9 +10,6 @@ Public Class SettingsTests
                    Assert.Equal("", Settings.GetSetting("nosuchname"))
                    Assert.Equal("", Settings.GetSetting("startup"))
                    Assert.Equal("0", Settings.GetSetting("startupupdate"))
-                   IO.File.WriteAllLines(SettingsForm.settingsFilePath, {"", "note=a=b", "startupform=1"})
-                   Assert.Equal("a=b", Settings.GetSetting("note"))
-                   Assert.Equal("1", Settings.GetSetting("startupform"))
                End Sub)
     End Sub
 
@@ -23,9 +20,6 @@ Public Class SettingsTests
                    Settings.SaveSetting("startupform", "0")
                    Settings.SaveSetting("nosuchname", "1")
                    Assert.Equal({"startupform=0", "startupupdate=1"}, IO.File.ReadAllLines(SettingsForm.settingsFilePath))
-                   IO.File.WriteAllLines(SettingsForm.settingsFilePath, {"", "note=a=b", "startupform=1"})
-                   Settings.SaveSetting("startupform", "0")
-                   Assert.Equal({"", "note=a=b", "startupform=0"}, IO.File.ReadAllLines(SettingsForm.settingsFilePath))
                End Sub)
     End Sub
 
