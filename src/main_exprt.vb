@@ -152,8 +152,8 @@ Partial Public Class main_exprt
                 Resolution3200x2400Form.TopMost = True
                 Resolution3200x2400Form.Show()
             ElseIf rbBSODBlue.Checked = True And RadioButton29.Checked = True Then
-                blue_3480x2400.Show()
-                blue_3480x2400.TopMost = True
+                blue_3840x2400.Show()
+                blue_3840x2400.TopMost = True
             ElseIf rbBSODBlack.Checked = True And RadioButton29.Checked = True Then
                 Resolution3840x2400Form.TopMost = True
                 Resolution3840x2400Form.Show()
