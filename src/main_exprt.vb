@@ -266,7 +266,7 @@ Partial Public Class main_exprt
         System.Diagnostics.Process.Start("http://vendor.example/")
     End Sub
     ' Handles rbCUSTOMBSOD.CheckedChanged
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCUSTOMBSOD.CheckedChanged
+    Private Sub rbCUSTOMBSOD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCUSTOMBSOD.CheckedChanged
 
         GroupBox1.Enabled = True
         GroupBox2.Enabled = True
@@ -319,7 +319,7 @@ Partial Public Class main_exprt
         rbBSODCustomColor.Enabled = True
     End Sub
     ' Handles rbIMAGEBSOD.CheckedChanged
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbIMAGEBSOD.CheckedChanged
+    Private Sub rbIMAGEBSOD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbIMAGEBSOD.CheckedChanged
 
         GroupBox1.Enabled = False
         GroupBox2.Enabled = False
@@ -368,7 +368,7 @@ Partial Public Class main_exprt
         rbBSODCustomColor.Enabled = False
     End Sub
     ' Handles rbBSODBlack.CheckedChanged
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlack.CheckedChanged
+    Private Sub rbBSODBlack_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlack.CheckedChanged
         ' Black is a stock colour, so the custom colour picker is locked. In image mode only the
         ' swatch shows the colour, while in custom mode the preview takes it too.
         btnBSODCustomColor.Enabled = False
@@ -382,7 +382,7 @@ Partial Public Class main_exprt
         End If
     End Sub
     ' Handles rbBSODBlue.CheckedChanged
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlue.CheckedChanged
+    Private Sub rbBSODBlue_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbBSODBlue.CheckedChanged
         ' Same as the black handler, with dark blue.
         btnBSODCustomColor.Enabled = False
         pbBSODCustomColor.Enabled = False
