@@ -56,7 +56,7 @@ Module StringExtensions
     <System.Runtime.CompilerServices.Extension()>
     Function ToInteger(ByVal bool As Boolean) As Integer
         ' Returns 1 or 0, matching the "1" values written to the settings file.
-        If bool = True Then Return "1" Else Return "0"
+        If bool = True Then Return 1 Else Return 0
     End Function
 
 End Module

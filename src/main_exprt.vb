@@ -21,7 +21,7 @@ Partial Public Class main_exprt
             Else
                 ' A text longer than 9999 characters opens nothing and shows no message.
                 ' customBSODtxtLENGTH lets the user see the count against this limit.
-                If tbBSODFile.TextLength > "9999" Then
+                If tbBSODFile.TextLength > 9999 Then
                 Else
                     ' The text is copied in before Show, so the form already holds it when it
                     ' appears.
@@ -231,11 +231,9 @@ Partial Public Class main_exprt
 
         rbIMAGEBSOD.Checked = True
         rbKBenable.Checked = True
-        Dim x As Integer
-        ' The integer becomes the string "30", and FindString returns the first item starting with
-        ' it. If none matches it returns -1, which clears the selection.
-        x = ComboBox2.FindString(30)
-        ComboBox2.SelectedIndex = x
+        ' FindString returns the first item starting with "30". If none matches it returns -1,
+        ' which clears the selection.
+        ComboBox2.SelectedIndex = ComboBox2.FindString("30")
 
     End Sub
     ' Handles EnableToolStripMenuItem1.Click
